@@ -169,7 +169,6 @@ Partial Class frmMain
         'optFormatAuto
         '
         Me.optFormatAuto.AutoSize = True
-        Me.optFormatAuto.Checked = True
         Me.optFormatAuto.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.optFormatAuto.Location = New System.Drawing.Point(16, 64)
         Me.optFormatAuto.Name = "optFormatAuto"
@@ -206,8 +205,6 @@ Partial Class frmMain
         'chkResumeOnLastImage
         '
         Me.chkResumeOnLastImage.AutoSize = True
-        Me.chkResumeOnLastImage.Checked = True
-        Me.chkResumeOnLastImage.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chkResumeOnLastImage.Location = New System.Drawing.Point(8, 48)
         Me.chkResumeOnLastImage.Name = "chkResumeOnLastImage"
         Me.chkResumeOnLastImage.Size = New System.Drawing.Size(238, 17)

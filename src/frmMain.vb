@@ -55,6 +55,8 @@ Public Class frmMain
         ' stored Rate outside 2–120 makes the Value assignment throw, so the control keeps its
         ' value of 5.
         On Error Resume Next
+        ' On a first run the key is made here, so the reads below get their defaults, not Nothing.
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\TorreRa\Scenes of Nature\Settings")
         ' Runs before the stored manual-controller choice is applied, so the checkbox is already
         ' enabled for registered users.
         Call RegUserSetup()
@@ -73,6 +75,9 @@ Public Class frmMain
             tmrStartPresentation.Enabled = True
         Else
             pnlStartPresentationTip.Visible = False
+        End If
+        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TorreRa\Scenes of Nature\Settings", "ResumeOnLastImage", "true") = "true" Then
+            chkResumeOnLastImage.Checked = True
         End If
         ' The box can be ticked even while it is disabled for unregistered users.
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TorreRa\Scenes of Nature\Settings", "ShowManualController", "false") = "true" Then

@@ -263,7 +263,7 @@ Public Class frmRegistration
             ' The message tells the user to enter the code exactly as it appears on their order
             ' confirmation.
             MsgBox("The registration code you have entered does not appear to be valid." & vbCrLf & vbCrLf & "Please check that you have entered your registration code exactly the way it appears on your order confirmation." & vbCrLf & vbCrLf & "If you have registered and the problem persists, please contact Brightleaf Software via our website at www.brightleaf.example/.", MsgBoxStyle.Exclamation, "Invalid Registration Code")
-            pnlLicense.Visible = True
+            pnlLicense.Visible = False
         End If
     End Sub
 

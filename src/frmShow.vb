@@ -214,16 +214,16 @@ L0:
 
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TorreRa\Scenes of Nature\Settings", "ResumeOnLastImage", "true") = "true" Then
             ' The registry value is converted to Integer implicitly. If that fails, CurrentImageID
-            ' stays 0, and the next line resets it to 1.
+            ' stays 0. The next line sets anything outside 1 to 39 to 0, so the show opens on photo 1.
             CurrentImageID = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TorreRa\Scenes of Nature\Settings", "LastImageID", "0")
-            If CurrentImageID < 1 Or CurrentImageID > 39 Then CurrentImageID = 1
+            If CurrentImageID < 1 Or CurrentImageID > 39 Then CurrentImageID = 0
         Else
-            CurrentImageID = 1
+            CurrentImageID = 0
         End If
         ' Layout is set before the first image loads so the first photo appears at its final size.
         SetDisplayImageSize()
         ' Advances from the resumed or default index, so with resume off the first photo shown is
-        ' number 2.
+        ' number 1.
         ChangeImageScene(True)
         tmrSlideControl.Interval = CInt(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TorreRa\Scenes of Nature\Settings", "Rate", "5")) * 1000
         tmrSlideControl.Enabled = True
