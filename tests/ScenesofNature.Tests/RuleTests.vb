@@ -89,10 +89,7 @@ Public Class RuleTests
     Public Sub Check16DigitCode_EnablesRegisterNowOnlyWithAllFourBoxesFull()
         Using registration As New frmRegistration
             registration.Show()
-            registration.txtSet1.Text = "AB12"
-            registration.txtSet2.Text = "CD34"
-            registration.txtSet3.Text = "EF56"
-            registration.txtSet4.Text = "gh7"
+            EnterCode(registration, "AB12", "CD34", "EF56", "gh7")
             Assert.Equal("GH7", registration.txtSet4.Text)
             Assert.False(registration.cmdVerifyReg.Enabled)
             registration.txtSet4.Text = "GH78"
@@ -109,9 +106,7 @@ Public Class RuleTests
             Using registration As New frmRegistration
                 registration.Show()
                 Dim boxes = {registration.txtSet1, registration.txtSet2, registration.txtSet3, registration.txtSet4}
-                For i = 0 To 3
-                    boxes(i).Text = If(i = shortBox, "AB", "AB12")
-                Next
+                EnterCode(registration, Enumerable.Range(0, 4).Select(Function(i) If(i = shortBox, "AB", "AB12")).ToArray())
                 registration.cmdVerifyReg.Enabled = True
                 WithDialogs(Sub() registration.cmdVerifyReg.PerformClick(), Reply(DialogResult.OK, messages))
                 Assert.True(boxes(shortBox).Focused)
@@ -127,9 +122,7 @@ Public Class RuleTests
         Dim messages As New List(Of String)
         Using registration As New frmRegistration
             registration.Show()
-            For Each box In {registration.txtSet1, registration.txtSet2, registration.txtSet3, registration.txtSet4}
-                box.Text = "ABCD"
-            Next
+            EnterCode(registration, "ABCD", "ABCD", "ABCD", "ABCD")
             WithDialogs(Sub() registration.cmdVerifyReg.PerformClick(), Reply(DialogResult.OK, messages))
             Assert.True(registration.pnlRegistration.Visible)
             Assert.False(registration.pnlLicense.Visible)
@@ -141,10 +134,7 @@ Public Class RuleTests
     Public Sub Registration_DeclineAsksFirst_AndEscapeClosesWithCancel()
         Using registration As New frmRegistration
             registration.Show()
-            registration.txtSet1.Text = "9265"
-            registration.txtSet2.Text = "6254"
-            registration.txtSet3.Text = "6285"
-            registration.txtSet4.Text = "3913"
+            EnterCode(registration, "9265", "6254", "6285", "3913")
             registration.cmdVerifyReg.PerformClick()
             WithDialogs(Sub() registration.cmdLicenseDecline.PerformClick(), Reply(DialogResult.No))
             Assert.True(registration.Visible)

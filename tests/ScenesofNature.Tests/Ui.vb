@@ -34,6 +34,14 @@ Public Module Ui
         Return show
     End Function
 
+    ''' <summary>Types the parts of a registration code into the dialog's boxes, one part a box.</summary>
+    Public Sub EnterCode(ByVal registration As frmRegistration, ByVal ParamArray parts() As String)
+        Dim boxes = {registration.txtSet1, registration.txtSet2, registration.txtSet3, registration.txtSet4}
+        For i = 0 To parts.Length - 1
+            boxes(i).Text = parts(i)
+        Next
+    End Sub
+
     ''' <summary>Calls a protected On... or Process... method, as the user's input would.</summary>
     Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal ParamArray args() As Object)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
