@@ -49,24 +49,31 @@ Public Module Ui
 
     ''' <summary>
     ''' Runs action; each window that it opens on top goes in turn to the next of steps, which must
-    ''' close it. A window past the last step is closed and fails the test.
+    ''' close it. A window past the last step, or a step that fails, closes the window and fails the
+    ''' test. A window is handed on at the second tick that finds it, so that a Load which pumps
+    ''' messages (frmShow's does) has ended by then.
     ''' </summary>
     Public Sub WithDialogs(ByVal action As Action, ByVal ParamArray steps() As Action(Of Form))
         Dim pending As New Queue(Of Action(Of Form))(steps)
         Dim seen As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
-        Dim extra As New List(Of String)
+        Dim candidate As Form = Nothing
+        Dim failure As Exception = Nothing
         Dim watch As New Timer With {.Interval = 100}
         AddHandler watch.Tick, Sub()
                                    Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso Not seen.Contains(f))
-                                   If top Is Nothing Then Return
+                                   If top Is Nothing OrElse top IsNot candidate Then
+                                       candidate = top
+                                       Return
+                                   End If
                                    seen.Add(top)
                                    watch.Stop()
-                                   If pending.Count = 0 Then
-                                       extra.Add(top.Text)
-                                       top.Close()
-                                   Else
+                                   Try
+                                       If pending.Count = 0 Then Throw New Xunit.Sdk.XunitException("Unexpected window: " & top.Text)
                                        pending.Dequeue()(top)
-                                   End If
+                                   Catch ex As Exception
+                                       If failure Is Nothing Then failure = ex
+                                       If Not top.IsDisposed Then top.Close()
+                                   End Try
                                    watch.Start()
                                End Sub
         watch.Start()
@@ -75,7 +82,7 @@ Public Module Ui
         Finally
             watch.Dispose()
         End Try
-        Assert.Empty(extra)
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Assert.Empty(pending)
     End Sub
 
