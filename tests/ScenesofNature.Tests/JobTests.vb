@@ -23,6 +23,7 @@ Public Class JobTests
     Public Sub Program_StartsFromItsExe_AndFileExitEndsIt()
         ' The exe beside the tests, not the shadow copy that the test runner loads.
         Dim program = Process.Start("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ScenesofNature.exe") & """")
+        ' Clicks File, then its Exit item, in the program's own window.
         Dim clicks = Process.Start(New ProcessStartInfo("xdotool", "search --sync --onlyvisible --name ""^Scenes of Nature$"" sleep 1 mousemove --window %1 29 14 click 1 sleep 0.5 mousemove --window %1 62 68 click 1") With {.UseShellExecute = False})
         Try
             Assert.True(clicks.WaitForExit(30000))
