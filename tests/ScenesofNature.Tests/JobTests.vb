@@ -110,19 +110,15 @@ Public Class JobTests
     <Fact>
     Public Sub Show_StepsThroughScenesAtTheRateAndSavesTheSceneOnAKey()
         Store("Rate", "3")
-        Using main = OpenMain()
-            WithDialogs(Sub() main.mnuStart.PerformClick(),
-                        Sub(form)
-                            Dim show = DirectCast(form, frmShow)
-                            Assert.Equal(1, show.CurrentImageID)
-                            Assert.NotNull(show.picPhotograph.Image)
-                            Assert.Equal(3000, show.tmrSlideControl.Interval)
-                            Assert.True(show.lblUnregisteredMessage.Visible)
-                            Raise(show.tmrSlideControl, "OnTick", EventArgs.Empty)
-                            Assert.Equal(2, show.CurrentImageID)
-                            Raise(show, "OnKeyDown", New KeyEventArgs(Keys.Space))
-                        End Sub)
-        End Using
+        Dim show = OpenShow()
+        Assert.Equal(1, show.CurrentImageID)
+        Assert.NotNull(show.picPhotograph.Image)
+        Assert.Equal(3000, show.tmrSlideControl.Interval)
+        Assert.True(show.lblUnregisteredMessage.Visible)
+        Raise(show.tmrSlideControl, "OnTick", EventArgs.Empty)
+        Assert.Equal(2, show.CurrentImageID)
+        Raise(show, "OnKeyDown", New KeyEventArgs(Keys.Space))
+        Assert.True(show.IsDisposed)
         Assert.Equal("2", CStr(Setting("LastImageID")))
     End Sub
 

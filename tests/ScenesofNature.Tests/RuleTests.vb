@@ -57,12 +57,11 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub Show_ClosesOnAnyClickOrKey_SavingTheScene()
+    Public Sub Show_ClosesOnAClickAnywhere_SavingTheScene()
         Dim closers As New List(Of Action(Of frmShow)) From {
             Sub(show) Raise(show, "OnClick", EventArgs.Empty),
             Sub(show) Raise(show.picPhotograph, "OnClick", EventArgs.Empty),
-            Sub(show) Raise(show.lblUnregisteredMessage, "OnClick", EventArgs.Empty),
-            Sub(show) Raise(show, "OnKeyDown", New KeyEventArgs(Keys.Escape))}
+            Sub(show) Raise(show.lblUnregisteredMessage, "OnClick", EventArgs.Empty)}
         For Each close In closers
             Store("LastImageID", "9")
             Dim show = OpenShow()
