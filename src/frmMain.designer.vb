@@ -50,7 +50,7 @@ Partial Class frmMain
         Me.mnuAbout = New System.Windows.Forms.ToolStripMenuItem
         Me.sepMPWebsite = New System.Windows.Forms.ToolStripSeparator
         Me.mnuVisitWebsite = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuBuyNow = New System.Windows.Forms.Button
+        Me.cmdBuyNow = New System.Windows.Forms.Button
         Me.pnlMainWindow = New System.Windows.Forms.Panel
         Me.pnlStartPresentationTip = New System.Windows.Forms.Panel
         Me.Label3 = New System.Windows.Forms.Label
@@ -308,15 +308,15 @@ Partial Class frmMain
         Me.mnuVisitWebsite.Size = New System.Drawing.Size(238, 22)
         Me.mnuVisitWebsite.Text = "Visit the TorreRa Website..."
         '
-        'mnuBuyNow
+        'cmdBuyNow
         '
-        Me.mnuBuyNow.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.mnuBuyNow.Location = New System.Drawing.Point(104, 96)
-        Me.mnuBuyNow.Name = "mnuBuyNow"
-        Me.mnuBuyNow.Size = New System.Drawing.Size(96, 31)
-        Me.mnuBuyNow.TabIndex = 2
-        Me.mnuBuyNow.Text = "Buy Now"
-        Me.mnuBuyNow.UseVisualStyleBackColor = True
+        Me.cmdBuyNow.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdBuyNow.Location = New System.Drawing.Point(104, 96)
+        Me.cmdBuyNow.Name = "cmdBuyNow"
+        Me.cmdBuyNow.Size = New System.Drawing.Size(96, 31)
+        Me.cmdBuyNow.TabIndex = 2
+        Me.cmdBuyNow.Text = "Buy Now"
+        Me.cmdBuyNow.UseVisualStyleBackColor = True
         '
         'pnlMainWindow
         '
@@ -367,7 +367,7 @@ Partial Class frmMain
         Me.pnlTrial.Controls.Add(Me.Label2)
         Me.pnlTrial.Controls.Add(Me.cmdRegistrationCode)
         Me.pnlTrial.Controls.Add(Me.Label1)
-        Me.pnlTrial.Controls.Add(Me.mnuBuyNow)
+        Me.pnlTrial.Controls.Add(Me.cmdBuyNow)
         Me.pnlTrial.Location = New System.Drawing.Point(0, 24)
         Me.pnlTrial.Name = "pnlTrial"
         Me.pnlTrial.Size = New System.Drawing.Size(552, 136)
@@ -454,7 +454,7 @@ Partial Class frmMain
     Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuBuyNow As System.Windows.Forms.Button
+    Friend WithEvents cmdBuyNow As System.Windows.Forms.Button
     Friend WithEvents pnlMainWindow As System.Windows.Forms.Panel
     Friend WithEvents pnlTrial As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label

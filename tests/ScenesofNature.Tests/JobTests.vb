@@ -149,7 +149,7 @@ Public Class JobTests
     <Fact>
     Public Sub WebLinks_IgnoreAHostThatCannotOpenThem()
         Using main = OpenMain()
-            main.mnuBuyNow.PerformClick()
+            main.cmdBuyNow.PerformClick()
             main.mnuVisitWebsite.PerformClick()
         End Using
         Using about As New frmAbout, registration As New frmRegistration
