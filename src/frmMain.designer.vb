@@ -48,7 +48,7 @@ Partial Class frmMain
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuHelp = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuAbout = New System.Windows.Forms.ToolStripMenuItem
-        Me.sepMPWebsite = New System.Windows.Forms.ToolStripSeparator
+        Me.sepMenuWebsite = New System.Windows.Forms.ToolStripSeparator
         Me.mnuVisitWebsite = New System.Windows.Forms.ToolStripMenuItem
         Me.cmdBuyNow = New System.Windows.Forms.Button
         Me.pnlMainWindow = New System.Windows.Forms.Panel
@@ -286,7 +286,7 @@ Partial Class frmMain
         '
         'mnuHelp
         '
-        Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuAbout, Me.sepMPWebsite, Me.mnuVisitWebsite})
+        Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuAbout, Me.sepMenuWebsite, Me.mnuVisitWebsite})
         Me.mnuHelp.Name = "mnuHelp"
         Me.mnuHelp.Size = New System.Drawing.Size(40, 20)
         Me.mnuHelp.Text = "&Help"
@@ -297,10 +297,10 @@ Partial Class frmMain
         Me.mnuAbout.Size = New System.Drawing.Size(238, 22)
         Me.mnuAbout.Text = "&About..."
         '
-        'sepMPWebsite
+        'sepMenuWebsite
         '
-        Me.sepMPWebsite.Name = "sepMPWebsite"
-        Me.sepMPWebsite.Size = New System.Drawing.Size(235, 6)
+        Me.sepMenuWebsite.Name = "sepMenuWebsite"
+        Me.sepMenuWebsite.Size = New System.Drawing.Size(235, 6)
         '
         'mnuVisitWebsite
         '
@@ -459,7 +459,7 @@ Partial Class frmMain
     Friend WithEvents pnlTrial As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents cmdRegistrationCode As System.Windows.Forms.Button
-    Friend WithEvents sepMPWebsite As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sepMenuWebsite As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuVisitWebsite As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents pnlStartPresentationTip As System.Windows.Forms.Panel
     Friend WithEvents Label3 As System.Windows.Forms.Label
