@@ -40,7 +40,7 @@ Public Class frmShow
     ''' centred branch runs.
     ''' </summary>
     Public Sub SetDisplayImageSize()
-        On Error GoTo L0
+        On Error GoTo CentreUnscaled
         Dim ImageWidth As Integer = 2048
         Dim ImageHeight As Integer = 1536
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TorreRa\Scenes of Nature\Settings", "DisplayFormat", "auto") = "auto" Then
@@ -60,7 +60,7 @@ Public Class frmShow
         End If
         Exit Sub
 ' Any error, such as an unreadable registry value, falls back to the unscaled, centred layout.
-L0:
+CentreUnscaled:
         picPhotograph.SizeMode = PictureBoxSizeMode.CenterImage
         picPhotograph.Dock = DockStyle.Fill
     End Sub
