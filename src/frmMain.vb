@@ -31,7 +31,7 @@ Public Class frmMain
         On Error Resume Next
         ' Multiplies seconds per scene by 40 and integer-divides by 60, dropping any remainder.
         ' For example, 5 gives 200 \ 60 = 3 minutes, and the maximum of 120 gives 4800 \ 60 = 80.
-        lblSeconds.Text = "seconds. (Approximate presentation runtime: " & CStr(CLng((updTimePerScene.Value * 40)) \ 60) & " minutes per loop)."
+        lblSeconds.Text = "seconds. (Approximate presentation runtime: " & CStr(CLng(updTimePerScene.Value * 40) \ 60) & " minutes per loop)."
     End Sub
 
     Sub StartSlideshow()
