@@ -135,7 +135,7 @@ Public Class frmMain
         newfrmAbout.ShowDialog()
     End Sub
 
-    Private Sub mnuBuyNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuyNow.Click
+    Private Sub cmdBuyNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuyNow.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("http://store.vendor.example")
     End Sub
